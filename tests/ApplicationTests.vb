@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class ApplicationTests
     Private Shared Sub RunUntilMainFormCloses()
         AddHandler My.Forms.Form1.Shown, Sub(sender, e) My.Forms.Form1.Close()

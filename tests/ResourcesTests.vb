@@ -1,7 +1,3 @@
-Imports System.Drawing
-Imports System.Globalization
-Imports Xunit
-
 Public Class ResourcesTests
     <Fact>
     Public Sub PropertiesReadTheirBitmapsFromTheEmbeddedSet()
